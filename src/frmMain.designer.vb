@@ -34,7 +34,7 @@ Partial Class frmMain
         Me.lbLen = New System.Windows.Forms.Label()
         Me.txtLen = New System.Windows.Forms.TextBox()
         Me.btnExe = New System.Windows.Forms.Button()
-        Me.Label1 = New System.Windows.Forms.Label()
+        Me.lblAftString = New System.Windows.Forms.Label()
         Me.txtAftString = New System.Windows.Forms.TextBox()
         Me.grpKind.SuspendLayout()
         Me.SuspendLayout()
@@ -150,14 +150,14 @@ Partial Class frmMain
         Me.btnExe.Text = "切り出し"
         Me.btnExe.UseVisualStyleBackColor = True
         '
-        'Label1
+        'lblAftString
         '
-        Me.Label1.AutoSize = True
-        Me.Label1.Location = New System.Drawing.Point(90, 180)
-        Me.Label1.Name = "Label1"
-        Me.Label1.Size = New System.Drawing.Size(94, 12)
-        Me.Label1.TabIndex = 9
-        Me.Label1.Text = "切り出し後文字列"
+        Me.lblAftString.AutoSize = True
+        Me.lblAftString.Location = New System.Drawing.Point(90, 180)
+        Me.lblAftString.Name = "lblAftString"
+        Me.lblAftString.Size = New System.Drawing.Size(94, 12)
+        Me.lblAftString.TabIndex = 9
+        Me.lblAftString.Text = "切り出し後文字列"
         '
         'txtAftString
         '
@@ -172,7 +172,7 @@ Partial Class frmMain
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(569, 224)
         Me.Controls.Add(Me.txtAftString)
-        Me.Controls.Add(Me.Label1)
+        Me.Controls.Add(Me.lblAftString)
         Me.Controls.Add(Me.btnExe)
         Me.Controls.Add(Me.txtLen)
         Me.Controls.Add(Me.lbLen)
@@ -202,7 +202,7 @@ Partial Class frmMain
     Friend WithEvents lbLen As System.Windows.Forms.Label
     Friend WithEvents txtLen As System.Windows.Forms.TextBox
     Friend WithEvents btnExe As System.Windows.Forms.Button
-    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents lblAftString As System.Windows.Forms.Label
     Friend WithEvents txtAftString As System.Windows.Forms.TextBox
 
 End Class
