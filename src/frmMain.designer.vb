@@ -31,7 +31,7 @@ Partial Class frmMain
         Me.txtString = New System.Windows.Forms.TextBox()
         Me.lblStart = New System.Windows.Forms.Label()
         Me.txtStart = New System.Windows.Forms.TextBox()
-        Me.lbLen = New System.Windows.Forms.Label()
+        Me.lblLen = New System.Windows.Forms.Label()
         Me.txtLen = New System.Windows.Forms.TextBox()
         Me.btnExe = New System.Windows.Forms.Button()
         Me.lblAftString = New System.Windows.Forms.Label()
@@ -125,14 +125,14 @@ Partial Class frmMain
         Me.txtStart.Size = New System.Drawing.Size(46, 19)
         Me.txtStart.TabIndex = 5
         '
-        'lbLen
+        'lblLen
         '
-        Me.lbLen.AutoSize = True
-        Me.lbLen.Location = New System.Drawing.Point(343, 133)
-        Me.lbLen.Name = "lbLen"
-        Me.lbLen.Size = New System.Drawing.Size(66, 12)
-        Me.lbLen.TabIndex = 6
-        Me.lbLen.Text = "切り出し長さ"
+        Me.lblLen.AutoSize = True
+        Me.lblLen.Location = New System.Drawing.Point(343, 133)
+        Me.lblLen.Name = "lblLen"
+        Me.lblLen.Size = New System.Drawing.Size(66, 12)
+        Me.lblLen.TabIndex = 6
+        Me.lblLen.Text = "切り出し長さ"
         '
         'txtLen
         '
@@ -175,7 +175,7 @@ Partial Class frmMain
         Me.Controls.Add(Me.lblAftString)
         Me.Controls.Add(Me.btnExe)
         Me.Controls.Add(Me.txtLen)
-        Me.Controls.Add(Me.lbLen)
+        Me.Controls.Add(Me.lblLen)
         Me.Controls.Add(Me.txtStart)
         Me.Controls.Add(Me.lblStart)
         Me.Controls.Add(Me.txtString)
@@ -199,7 +199,7 @@ Partial Class frmMain
     Friend WithEvents txtString As System.Windows.Forms.TextBox
     Friend WithEvents lblStart As System.Windows.Forms.Label
     Friend WithEvents txtStart As System.Windows.Forms.TextBox
-    Friend WithEvents lbLen As System.Windows.Forms.Label
+    Friend WithEvents lblLen As System.Windows.Forms.Label
     Friend WithEvents txtLen As System.Windows.Forms.TextBox
     Friend WithEvents btnExe As System.Windows.Forms.Button
     Friend WithEvents lblAftString As System.Windows.Forms.Label
