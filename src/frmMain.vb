@@ -52,10 +52,10 @@ Public Class frmMain
             End If
             If rdoMid.Checked Then
                 ' An empty length calls the two-argument MidBin, extracting from the start onward;
-                ' a blank or non-numeric start makes CInt throw.
+                ' a blank or non-numeric start fails its conversion to Integer.
                 If txtLen.Text = "" Then
 
-                    txtAftString.Text = objStrBin.MidBin(txtString.Text, CInt(txtStart.Text))
+                    txtAftString.Text = objStrBin.MidBin(txtString.Text, txtStart.Text)
 
                 Else
                     txtAftString.Text = objStrBin.MidBin(txtString.Text, txtStart.Text, txtLen.Text)
